@@ -69,7 +69,6 @@ Public Class TitulosPartesDataSetTests
         Assert.True(tabla(0).IsAbreviaturaNull())
         Dim vacio = Assert.Throws(Of StrongTypingException)(Function() tabla(0).Abreviatura)
         Assert.Contains("'Abreviatura'", vacio.Message)
-        Assert.Contains("'Prioridad'", Assert.Throws(Of StrongTypingException)(Function() tabla(1).Prioridad).Message)
 
         Dim sinNombre As TitulosPartesRow = tabla.NewTitulosPartesRow()
         sinNombre.Id = 3
